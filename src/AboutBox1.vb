@@ -1,0 +1,13 @@
+''' <summary>
+''' Shows the program's name and version; OK closes it.
+''' </summary>
+Public Class AboutBox1
+
+    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        lblAbout.Text = My.Application.Info.ProductName & vbCrLf & "Version " & My.Application.Info.Version.ToString
+    End Sub
+
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Me.Close()
+    End Sub
+End Class
