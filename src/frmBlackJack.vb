@@ -441,7 +441,8 @@ Public Class frmBlackJack
             MessageBox.Show("Dealer Went Over! You Win!")
             youwin = True
             dealerbusted = True
-        ElseIf pcTotal > 16 Then
+        Else
+            ' The dealer also stands when five cards leave it at 16 or under.
             MessageBox.Show("Dealer Holds")
             lblDealerCard1.Text = CStr(pcCard1)
             dealerholds = True
@@ -524,10 +525,11 @@ Public Class frmBlackJack
 
     ''' <summary>
     ''' Closing the window asks the same walk away question and records the score when the player
-    ''' answers Yes.
+    ''' answers Yes; No keeps the game open.
     ''' </summary>
     Private Sub frmBlackJack_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         quit()
+        e.Cancel = True
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
