@@ -95,7 +95,7 @@ Public Class GameTests
     Public Sub HitDrawsUntilOverTwentyOneLosesOrFiveCardsWin()
         Bet("20")
         game.btnDeal.PerformClick()
-        Dim messages As New List(Of String)
+        Dim messages As List(Of String)
         Dim hits = 0
         Do
             Dim total = CInt(game.lblyTotal.Text)
@@ -164,9 +164,6 @@ Public Class GameTests
 
     <Fact>
     Public Sub WalkAwayExitAndClosingAskFirstAndNoKeepsTheGame()
-        Bet("20")
-        game.btnDeal.PerformClick()
-        game.MenuItem6.PerformClick()
         For Each leave As Action In {Sub() game.btnwalkaway.PerformClick(), Sub() game.MenuItem8.PerformClick(), Sub() game.Close()}
             Assert.Equal({"Are You Sure You Want To Leave?"}, Answer(leave, "No"))
             Assert.True(game.Visible)
