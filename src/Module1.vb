@@ -9,12 +9,15 @@ Module Module1
         Dim numValue As Integer
         Dim NewText As String = ""
         Dim readerFile As StreamReader = New StreamReader("scores.txt")
-        ' The stored count goes up by one for the entry being added, e.g. 3 becomes 4.
-        numValue = CInt(CDbl(readerFile.ReadLine) + 1)
-        Do
-            OldText += readerFile.ReadLine & vbCrLf
-        Loop While readerFile.Peek() <> -1
-        readerFile.Close()
+        Try
+            ' The stored count goes up by one for the entry being added, e.g. 3 becomes 4.
+            numValue = CInt(CDbl(readerFile.ReadLine) + 1)
+            Do While readerFile.Peek() <> -1
+                OldText += readerFile.ReadLine & vbCrLf
+            Loop
+        Finally
+            readerFile.Close()
+        End Try
         Dim objWriter As New System.IO.StreamWriter("scores.txt")
         ' The new entry goes last without a line break; the next call's read loop adds one when
         ' copying it.
@@ -26,27 +29,32 @@ Module Module1
     Public Function GenerateHighScoreList(ByVal ScoresToShow As Integer) As String
         Dim ScoreValues As Integer()
         Dim HighScoresString As String = ""
+        Dim UserNames As String()
+        Dim all As String()
         Dim readerFile As StreamReader = New StreamReader("scores.txt")
-        ' Arrays are sized from the count line, so it must equal the number of entry lines.
-        ReDim ScoreValues(CInt(CDbl(readerFile.ReadLine) - 1))
-        Dim UserNames(ScoreValues.Length - 1) As String
-        Dim all(ScoreValues.Length - 1) As String
         Dim counter As Integer
         Dim counter2 As Integer
         Dim tempEle As Integer
         Dim tempName As String
         Dim j As Integer
 
-        Do
-            all(counter) = readerFile.ReadLine
-            counter += 1
-        Loop While readerFile.Peek() <> -1
-        readerFile.Close()
+        Try
+            ' Arrays are sized from the count line, so it must equal the number of entry lines.
+            ReDim ScoreValues(CInt(CDbl(readerFile.ReadLine) - 1))
+            ReDim UserNames(ScoreValues.Length - 1)
+            ReDim all(ScoreValues.Length - 1)
+            Do While readerFile.Peek() <> -1
+                all(counter) = readerFile.ReadLine
+                counter += 1
+            Loop
+        Finally
+            readerFile.Close()
+        End Try
 
         For j = 0 To UserNames.Length - 1
-            ' Splits at the first comma, e.g. "Ann, 150" gives Ann and 150.
-            UserNames(j) = all(j).Substring(0, all(j).IndexOf(", "))
-            all(j) = all(j).Substring(all(j).IndexOf(",") + 2)
+            ' Splits at the last comma, e.g. "Ann, Jr, 150" gives Ann, Jr and 150.
+            UserNames(j) = all(j).Substring(0, all(j).LastIndexOf(", "))
+            all(j) = all(j).Substring(all(j).LastIndexOf(", ") + 2)
 
         Next
 

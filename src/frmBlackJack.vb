@@ -102,6 +102,7 @@ Public Class frmBlackJack
 
         txtBet.Text = ""
         dealerbusted = False
+        dealerholds = False
 
         btnwalkaway.Visible = True
 
@@ -373,7 +374,10 @@ Public Class frmBlackJack
                 pcCards = 6
             End If
 
-            If pcCard3 = 11 Then
+            If pcCard3 = 1 Then
+                lblDealerCard3.Text = "A"
+                Me.Refresh()
+            ElseIf pcCard3 = 11 Then
 
                 lblDealerCard3.Text = "J"
                 pcCard3 = 10
@@ -391,7 +395,10 @@ Public Class frmBlackJack
                 Me.Refresh()
 
             End If
-            If pcCard4 = 11 Then
+            If pcCard4 = 1 Then
+                lblDealerCard4.Text = "A"
+                Me.Refresh()
+            ElseIf pcCard4 = 11 Then
 
                 lblDealerCard4.Text = "J"
                 pcCard4 = 10
@@ -409,7 +416,10 @@ Public Class frmBlackJack
                 Me.Refresh()
 
             End If
-            If pcCard5 = 11 Then
+            If pcCard5 = 1 Then
+                lblDealerCard5.Text = "A"
+                Me.Refresh()
+            ElseIf pcCard5 = 11 Then
 
                 lblDealerCard5.Text = "J"
                 pcCard5 = 10
@@ -431,7 +441,8 @@ Public Class frmBlackJack
         Loop
 
 
-        If pcCards = 5 And pcTotal <= 21 Then
+        ' The count is set to 6 once the fifth card is drawn, which ends the loop above.
+        If pcCards = 6 And pcTotal <= 21 Then
             MessageBox.Show("Dealer Wins With 5 Cards and Under 21")
             youlose = True
         End If
@@ -441,15 +452,14 @@ Public Class frmBlackJack
             MessageBox.Show("Dealer Went Over! You Win!")
             youwin = True
             dealerbusted = True
-        Else
-            ' The dealer also stands when five cards leave it at 16 or under.
+        ElseIf pcTotal > 16 Then
             MessageBox.Show("Dealer Holds")
             lblDealerCard1.Text = CStr(pcCard1)
             dealerholds = True
 
         End If
 
-        If dealerholds = True And dealerbusted = False Then
+        If dealerholds = True And dealerbusted = False And youlose = False Then
             ' Ties go to the dealer, because an equal total counts as a loss.
             If pcTotal >= ytotal And youwin = False Then
                 MessageBox.Show("Dealer Had: " & pcTotal & " And You Had: " & ytotal & " You lose!")
@@ -499,7 +509,7 @@ Public Class frmBlackJack
             If yourmoney <= 1000 Then MessageBox.Show("You are average! You made $" & yourmoney - 100 & " On Top of the $100 you started with!") : End
             If yourmoney <= 2000 Then MessageBox.Show(" You are above average! You made $" & yourmoney - 100 & " On Top of the $100 you started with") : End
             If yourmoney <= 3500 Then MessageBox.Show("You are almost a pro! You made " & yourmoney - 100 & " On Top of the $100 you started with!") : End
-            If yourmoney >= 5000 Then MessageBox.Show("You beat the pros! You made $" & yourmoney - 100 & " On Top of the $100 you started with!")
+            If yourmoney > 3500 Then MessageBox.Show("You beat the pros! You made $" & yourmoney - 100 & " On Top of the $100 you started with!")
             End
         End If
     End Sub

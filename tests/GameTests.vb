@@ -117,21 +117,30 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub HoldLetsTheDealerDrawThenPaysTheWinner()
-        Bet("20")
-        game.btnDeal.PerformClick()
-        Dim yours = CInt(game.lblyTotal.Text)
-        Dim messages = Answer(Sub() game.BtnHold.PerformClick())
-        If messages(0) = "Dealer Went Over! You Win!" Then
-            Assert.Equal("$120", game.lblYourMoney.Text)
-        Else
-            Assert.Equal("Dealer Holds", messages(0))
-            Dim dealers = CInt(messages(1).Split(" "c)(2))
-            Dim youWin = dealers < yours
-            Assert.Equal("Dealer Had: " & dealers & " And You Had: " & yours & If(youWin, " You Win!", " You lose!"), messages(1))
-            Assert.Equal(If(youWin, "$120", "$80"), game.lblYourMoney.Text)
-        End If
-        AssertTableCleared()
+    Public Sub HoldLetsTheDealerDrawThenPaysTheWinnerAndFiveDealerCardsWin()
+        For hand = 1 To 300
+            game.MenuItem6.PerformClick()
+            Bet("20")
+            game.btnDeal.PerformClick()
+            Dim yours = CInt(game.lblyTotal.Text)
+            Dim messages = Answer(Sub() game.BtnHold.PerformClick())
+            If messages(0) = "Dealer Went Over! You Win!" Then
+                Assert.Equal("$120", game.lblYourMoney.Text)
+            ElseIf messages(0) = "Dealer Wins With 5 Cards and Under 21" Then
+                Assert.DoesNotContain(messages, Function(m) m.StartsWith("Dealer Had"))
+                Assert.Equal("$80", game.lblYourMoney.Text)
+                AssertTableCleared()
+                Return
+            Else
+                Assert.Equal("Dealer Holds", messages(0))
+                Dim dealers = CInt(messages(1).Split(" "c)(2))
+                Dim youWin = dealers < yours
+                Assert.Equal("Dealer Had: " & dealers & " And You Had: " & yours & If(youWin, " You Win!", " You lose!"), messages(1))
+                Assert.Equal(If(youWin, "$120", "$80"), game.lblYourMoney.Text)
+            End If
+            AssertTableCleared()
+        Next
+        Assert.Fail("the dealer never drew five cards")
     End Sub
 
     <Fact>

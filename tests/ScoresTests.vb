@@ -10,6 +10,11 @@ Public Class ScoresTests
                 addScoreToList(300, "Cy")
                 Assert.Equal({"3", "Ann, 150", "Bob, 80", "Cy, 300"}, File.ReadAllLines("scores.txt"))
             End Sub)
+        InScoresFolder("0" & vbCrLf,
+            Sub()
+                addScoreToList(80, "Bob")
+                Assert.Equal({"1", "Bob, 80"}, File.ReadAllLines("scores.txt"))
+            End Sub)
     End Sub
 
     <Fact>
@@ -19,6 +24,9 @@ Public Class ScoresTests
                 Assert.Equal("Ed, 1000" & vbCrLf & "Cy, 300" & vbCrLf & "Ann, 150" & vbCrLf & "Flo, 120" & vbCrLf & "Bob, 80" & vbCrLf, GenerateHighScoreList(5))
                 Assert.Equal("Ed, 1000" & vbCrLf, GenerateHighScoreList(1))
             End Sub)
+        InScoresFolder("0", Sub() Assert.Equal("", GenerateHighScoreList(5)))
+        InScoresFolder("2" & vbCrLf & "Ann, Jr, 150" & vbCrLf & "Bob, 300",
+            Sub() Assert.Equal("Bob, 300" & vbCrLf & "Ann, Jr, 150" & vbCrLf, GenerateHighScoreList(5)))
     End Sub
 
     <Fact>
