@@ -7,11 +7,10 @@ Module Module1
     Public Sub addScoreToList(ByVal userScore As Integer, ByVal userName As String)
         Dim OldText As String = ""
         Dim numValue As Integer
-        Dim NewText As String = ""
         Dim readerFile As StreamReader = New StreamReader("scores.txt")
         Try
             ' The stored count goes up by one for the entry being added, e.g. 3 becomes 4.
-            numValue = CInt(CDbl(readerFile.ReadLine) + 1)
+            numValue = CInt(readerFile.ReadLine) + 1
             Do While readerFile.Peek() <> -1
                 OldText += readerFile.ReadLine & vbCrLf
             Loop
@@ -21,8 +20,7 @@ Module Module1
         Dim objWriter As New System.IO.StreamWriter("scores.txt")
         ' The new entry goes last without a line break; the next call's read loop adds one when
         ' copying it.
-        NewText = numValue & vbCrLf & OldText & userName & ", " & userScore
-        objWriter.Write(NewText)
+        objWriter.Write(numValue & vbCrLf & OldText & userName & ", " & userScore)
         objWriter.Close()
     End Sub
 
@@ -40,7 +38,7 @@ Module Module1
 
         Try
             ' Arrays are sized from the count line, so it must equal the number of entry lines.
-            ReDim ScoreValues(CInt(CDbl(readerFile.ReadLine) - 1))
+            ReDim ScoreValues(CInt(readerFile.ReadLine) - 1)
             ReDim UserNames(ScoreValues.Length - 1)
             ReDim all(ScoreValues.Length - 1)
             Do While readerFile.Peek() <> -1

@@ -479,10 +479,7 @@ Public Class frmBlackJack
     ''' drawn so far.
     ''' </summary>
     Private Function GetDealerTotal() As Integer
-        Dim total As Integer
-
-        total = pcCard1 + pcCard2 + pcCard3 + pcCard4 + pcCard5
-        Return total
+        Return pcCard1 + pcCard2 + pcCard3 + pcCard4 + pcCard5
     End Function
 
     Private Sub BtnHold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnHold.Click
@@ -490,9 +487,7 @@ Public Class frmBlackJack
 
     End Sub
     Private Function GetUserTotal() As Integer
-        Dim total As Integer
-        total = ycard1 + ycard2 + ycard3 + ycard4 + ycard5
-        Return total
+        Return ycard1 + ycard2 + ycard3 + ycard4 + ycard5
     End Function
 
     Private Sub btnwalkaway_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnwalkaway.Click
