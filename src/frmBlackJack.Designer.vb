@@ -43,20 +43,20 @@ Partial Class frmBlackJack
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem7 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem9 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOptions As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHelpScreen As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHelpSeparator As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuAbout As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuOptionsSeparator As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuHighScores As System.Windows.Forms.MenuItem
     Friend WithEvents lblYourCard1 As System.Windows.Forms.Label
     Friend WithEvents lblYourCard2 As System.Windows.Forms.Label
     Friend WithEvents lblyourcard3 As System.Windows.Forms.Label
     Friend WithEvents lblyourcard4 As System.Windows.Forms.Label
     Friend WithEvents lblyourcard5 As System.Windows.Forms.Label
-    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuNewGame As System.Windows.Forms.MenuItem
     Friend WithEvents os As System.Windows.Forms.OpenFileDialog
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
@@ -86,21 +86,21 @@ Partial Class frmBlackJack
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.MainMenu1 = New System.Windows.Forms.MainMenu(Me.components)
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem9 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem7 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem8 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem3 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem4 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem5 = New System.Windows.Forms.MenuItem()
+        Me.mnuOptions = New System.Windows.Forms.MenuItem()
+        Me.mnuHighScores = New System.Windows.Forms.MenuItem()
+        Me.mnuOptionsSeparator = New System.Windows.Forms.MenuItem()
+        Me.mnuExit = New System.Windows.Forms.MenuItem()
+        Me.mnuHelp = New System.Windows.Forms.MenuItem()
+        Me.mnuHelpScreen = New System.Windows.Forms.MenuItem()
+        Me.mnuHelpSeparator = New System.Windows.Forms.MenuItem()
+        Me.mnuAbout = New System.Windows.Forms.MenuItem()
         Me.lblYourCard2 = New System.Windows.Forms.Label()
         Me.lblyourcard3 = New System.Windows.Forms.Label()
         Me.lblyourcard4 = New System.Windows.Forms.Label()
         Me.lblyourcard5 = New System.Windows.Forms.Label()
         Me.lblYourCard1 = New System.Windows.Forms.Label()
         Me.os = New System.Windows.Forms.OpenFileDialog()
-        Me.MenuItem6 = New System.Windows.Forms.MenuItem()
+        Me.mnuNewGame = New System.Windows.Forms.MenuItem()
         CType(Me.picChips, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.grpMoney.SuspendLayout()
         Me.grpPot.SuspendLayout()
@@ -326,50 +326,50 @@ Partial Class frmBlackJack
         '
         'MainMenu1
         '
-        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem2})
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuOptions, Me.mnuHelp})
         '
-        'MenuItem1
+        'mnuOptions
         '
-        Me.MenuItem1.Index = 0
-        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem6, Me.MenuItem9, Me.MenuItem7, Me.MenuItem8})
-        Me.MenuItem1.Text = "Options"
+        Me.mnuOptions.Index = 0
+        Me.mnuOptions.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNewGame, Me.mnuHighScores, Me.mnuOptionsSeparator, Me.mnuExit})
+        Me.mnuOptions.Text = "Options"
         '
-        'MenuItem9
+        'mnuHighScores
         '
-        Me.MenuItem9.Index = 1
-        Me.MenuItem9.Shortcut = System.Windows.Forms.Shortcut.CtrlH
-        Me.MenuItem9.Text = "High Scores"
+        Me.mnuHighScores.Index = 1
+        Me.mnuHighScores.Shortcut = System.Windows.Forms.Shortcut.CtrlH
+        Me.mnuHighScores.Text = "High Scores"
         '
-        'MenuItem7
+        'mnuOptionsSeparator
         '
-        Me.MenuItem7.Index = 2
-        Me.MenuItem7.Text = "-"
+        Me.mnuOptionsSeparator.Index = 2
+        Me.mnuOptionsSeparator.Text = "-"
         '
-        'MenuItem8
+        'mnuExit
         '
-        Me.MenuItem8.Index = 3
-        Me.MenuItem8.Text = "Exit"
+        Me.mnuExit.Index = 3
+        Me.mnuExit.Text = "Exit"
         '
-        'MenuItem2
+        'mnuHelp
         '
-        Me.MenuItem2.Index = 1
-        Me.MenuItem2.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem3, Me.MenuItem4, Me.MenuItem5})
-        Me.MenuItem2.Text = "Help"
+        Me.mnuHelp.Index = 1
+        Me.mnuHelp.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuHelpScreen, Me.mnuHelpSeparator, Me.mnuAbout})
+        Me.mnuHelp.Text = "Help"
         '
-        'MenuItem3
+        'mnuHelpScreen
         '
-        Me.MenuItem3.Index = 0
-        Me.MenuItem3.Text = "Help Screen"
+        Me.mnuHelpScreen.Index = 0
+        Me.mnuHelpScreen.Text = "Help Screen"
         '
-        'MenuItem4
+        'mnuHelpSeparator
         '
-        Me.MenuItem4.Index = 1
-        Me.MenuItem4.Text = "-"
+        Me.mnuHelpSeparator.Index = 1
+        Me.mnuHelpSeparator.Text = "-"
         '
-        'MenuItem5
+        'mnuAbout
         '
-        Me.MenuItem5.Index = 2
-        Me.MenuItem5.Text = "About"
+        Me.mnuAbout.Index = 2
+        Me.mnuAbout.Text = "About"
         '
         'lblYourCard2
         '
@@ -426,10 +426,10 @@ Partial Class frmBlackJack
         Me.os.DefaultExt = "bjs"
         Me.os.Title = "Load Skin"
         '
-        'MenuItem6
+        'mnuNewGame
         '
-        Me.MenuItem6.Index = 0
-        Me.MenuItem6.Text = "New Game"
+        Me.mnuNewGame.Index = 0
+        Me.mnuNewGame.Text = "New Game"
         '
         'frmBlackJack
         '

@@ -537,24 +537,24 @@ Public Class frmBlackJack
         e.Cancel = True
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+    Private Sub mnuHelpScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpScreen.Click
         Dim helpScreen As New frmHelp
         helpScreen.Show()
     End Sub
 
-    Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         quit()
     End Sub
 
-    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
+    Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
         AboutBox1.Show()
     End Sub
 
-    Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
+    Private Sub mnuHighScores_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHighScores.Click
         MessageBox.Show("High Scores:" & vbCrLf & GenerateHighScoreList(5))
     End Sub
 
-    Private Sub MenuItem6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
+    Private Sub mnuNewGame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNewGame.Click
         InitalizeGame()
         ' Passing 3 clears the table with neither a payout nor the game over check, after the
         ' balance has been reset to $100.

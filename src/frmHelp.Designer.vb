@@ -24,7 +24,7 @@ Partial Class frmHelp
     Private Sub InitializeComponent()
         Me.lblHelp = New System.Windows.Forms.Label
         Me.lblRulesANDHelp = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnHighScores = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'lblHelp
@@ -45,21 +45,21 @@ Partial Class frmHelp
         Me.lblRulesANDHelp.Text = "Rules and Help"
         Me.lblRulesANDHelp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Button1
+        'btnHighScores
         '
-        Me.Button1.BackColor = System.Drawing.Color.Gainsboro
-        Me.Button1.Location = New System.Drawing.Point(24, 352)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(176, 40)
-        Me.Button1.TabIndex = 2
-        Me.Button1.Text = "High Scores"
+        Me.btnHighScores.BackColor = System.Drawing.Color.Gainsboro
+        Me.btnHighScores.Location = New System.Drawing.Point(24, 352)
+        Me.btnHighScores.Name = "btnHighScores"
+        Me.btnHighScores.Size = New System.Drawing.Size(176, 40)
+        Me.btnHighScores.TabIndex = 2
+        Me.btnHighScores.Text = "High Scores"
         '
         'frmHelp
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(240, 398)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnHighScores)
         Me.Controls.Add(Me.lblRulesANDHelp)
         Me.Controls.Add(Me.lblHelp)
         Me.MaximizeBox = False
@@ -68,5 +68,5 @@ Partial Class frmHelp
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnHighScores As System.Windows.Forms.Button
 End Class

@@ -9,7 +9,7 @@ Public Class frmHelp
         lblHelp.Text += vbCrLf & vbCrLf & "Betting: You bet before you recieve your cards, the pot is double your bet, if you loose the dealer wins the pot. if you loose the dealer will win the pot, if you win you will get the pot. The game is over when you are out of money"
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnHighScores_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHighScores.Click
         ' Shows at most five entries, highest first; reading scores.txt from the working directory
         ' means it must exist with its count header.
         MessageBox.Show("High Scores:" & vbCrLf & GenerateHighScoreList(5))

@@ -119,7 +119,7 @@ Public Class GameTests
     <Fact>
     Public Sub HoldLetsTheDealerDrawThenPaysTheWinnerAndFiveDealerCardsWin()
         For hand = 1 To 300
-            game.MenuItem6.PerformClick()
+            game.mnuNewGame.PerformClick()
             Bet("20")
             game.btnDeal.PerformClick()
             Dim yours = CInt(game.lblyTotal.Text)
@@ -146,7 +146,7 @@ Public Class GameTests
     <Fact>
     Public Sub LosingTheLastDollarOffersANewGameAtOneHundred()
         For hand = 1 To 100
-            game.MenuItem6.PerformClick()
+            game.mnuNewGame.PerformClick()
             game.btnAllin.PerformClick()
             game.btnDeal.PerformClick()
             Dim messages As New List(Of String)
@@ -166,14 +166,14 @@ Public Class GameTests
     Public Sub NewGameBringsBackOneHundredAndClearsTheTable()
         Bet("20")
         game.btnDeal.PerformClick()
-        game.MenuItem6.PerformClick()
+        game.mnuNewGame.PerformClick()
         Assert.Equal("$100", game.lblYourMoney.Text)
         AssertTableCleared()
     End Sub
 
     <Fact>
     Public Sub WalkAwayExitAndClosingAskFirstAndNoKeepsTheGame()
-        For Each leave As Action In {Sub() game.btnwalkaway.PerformClick(), Sub() game.MenuItem8.PerformClick(), Sub() game.Close()}
+        For Each leave As Action In {Sub() game.btnwalkaway.PerformClick(), Sub() game.mnuExit.PerformClick(), Sub() game.Close()}
             Assert.Equal({"Are You Sure You Want To Leave?"}, Answer(leave, "No"))
             Assert.True(game.Visible)
         Next
@@ -181,7 +181,7 @@ Public Class GameTests
 
     <Fact>
     Public Sub HelpScreenOpensTheRules()
-        game.MenuItem3.PerformClick()
+        game.mnuHelpScreen.PerformClick()
         Dim help = Application.OpenForms.OfType(Of frmHelp)().Single()
         Assert.StartsWith("Object: To have the closest total card value to 21", help.lblHelp.Text)
     End Sub
@@ -190,7 +190,7 @@ Public Class GameTests
     Public Sub AboutShowsTheNameAndVersionAndOpensAgainAfterOk()
         Dim program = GetType(frmBlackJack).Assembly.GetName()
         For Each time In {1, 2}
-            game.MenuItem5.PerformClick()
+            game.mnuAbout.PerformClick()
             Dim about = Application.OpenForms.OfType(Of AboutBox1)().Single()
             Assert.Equal(program.Name & vbCrLf & "Version " & program.Version.ToString, about.lblAbout.Text)
             about.btnOK.PerformClick()

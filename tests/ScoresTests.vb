@@ -37,8 +37,8 @@ Public Class ScoresTests
                 Using game As New frmBlackJack, help As New frmHelp
                     game.Show()
                     help.Show()
-                    Assert.Equal({expected}, Answer(Sub() game.MenuItem9.PerformClick()))
-                    Assert.Equal({expected}, Answer(Sub() help.Button1.PerformClick()))
+                    Assert.Equal({expected}, Answer(Sub() game.mnuHighScores.PerformClick()))
+                    Assert.Equal({expected}, Answer(Sub() help.btnHighScores.PerformClick()))
                 End Using
             End Sub)
     End Sub
